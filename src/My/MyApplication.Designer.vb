@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.VelveVex.My.Forms.frmPrincipal
+            Me.MainForm = Global.VelveVex.My.Forms.frmStart
         End Sub
     End Class
 End Namespace
