@@ -17,6 +17,9 @@ Public Class AssistantTests
         Taper(identification.txtNom, "é")
         Assert.Equal("E", identification.txtNom.Text)
         Assert.True(identification.btnSuivant.Enabled)
+        identification.txtNom.Text = ""
+        Assert.False(identification.btnSuivant.Enabled)
+        Taper(identification.txtNom, "Jean")
         identification.btnSuivant.PerformClick()
         Assert.Null(Ouvert(Of frmIdentification)())
 
