@@ -23,9 +23,7 @@ Public Class DémarrageTests
     End Function
 
     Private Sub Démarrer()
-        Dim d = VelveVex.My.Forms.frmStart
-        d.Show()
-        Console.WriteLine("DEBUG disposed={0} visible={1} created={2}", d.IsDisposed, d.Visible, d.IsHandleCreated)
+        VelveVex.My.Forms.frmStart.Show()
         Assert.Null(Ouvert(Of frmStart)())
     End Sub
 
