@@ -31,7 +31,7 @@ Module ContrôleDeSaisieAlphanumériqueASCII
                     NUM_CHAR = "C"
                 Case "D", "d"
                     NUM_CHAR = "D"
-                Case "É", "È", "Ê", "Ë", "é", "è", "ê", "E", "e"
+                Case "É", "È", "Ê", "Ë", "é", "è", "ê", "ë", "E", "e"
                     NUM_CHAR = "E"
                 Case "F", "f"
                     NUM_CHAR = "F"
@@ -112,7 +112,7 @@ Module ContrôleDeSaisieAlphanumériqueASCII
                     NUM_CHAR = "C"
                 Case "D", "d"
                     NUM_CHAR = "D"
-                Case "É", "È", "Ê", "Ë", "é", "è", "ê", "E", "e"
+                Case "É", "È", "Ê", "Ë", "é", "è", "ê", "ë", "E", "e"
                     NUM_CHAR = "E"
                 Case "F", "f"
                     NUM_CHAR = "F"
@@ -176,7 +176,7 @@ Module ContrôleDeSaisieAlphanumériqueASCII
         Dim CAR As Char
         CAR = EEE.KeyChar
         Select Case CAR
-            Case "É", "È", "Ê", "Ë", "é", "è", "ê"
+            Case "É", "È", "Ê", "Ë", "é", "è", "ê", "ë"
                 ' The replacement is written at the caret, and Handled stops the text box from
                 ' also inserting the typed key.
                 CType(SENDERR, TextBox).SelectedText = "E"

@@ -16,6 +16,8 @@ Public Class AssistantTests
         Assert.False(identification.btnSuivant.Enabled)
         Taper(identification.txtNom, "é")
         Assert.Equal("E", identification.txtNom.Text)
+        Taper(identification.txtNom, "ë")
+        Assert.Equal("EE", identification.txtNom.Text)
         Assert.True(identification.btnSuivant.Enabled)
         identification.txtNom.Text = ""
         Assert.False(identification.btnSuivant.Enabled)
