@@ -1,10 +1,10 @@
 Public Class frmBienvenu
 
     ''' <summary>
-    ''' Runs on this form's own Load despite the handler name; the texts below replace the
-    ''' designer's placeholders, so the name and version shown always come from the assembly info.
+    ''' The texts below replace the designer's placeholders, so the name and version shown always
+    ''' come from the assembly info.
     ''' </summary>
-    Private Sub frmChoixTypeRéférencement_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBienvenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CenterToScreen()
 
         lblApplication.Text = My.Application.Info.AssemblyName.ToString

@@ -115,7 +115,7 @@ Public Class frmRéférencementDefProv
 
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkLabPasserCommande.LinkClicked
+    Private Sub linkLabPasserCommande_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkLabPasserCommande.LinkClicked
 
         If linkLabPasserCommande.Text = "Passer Demande de Code d'Accès Provisoire" Then
             Try
